@@ -1,5 +1,9 @@
 Partial Public Class AuthenticationForm
 
+    Public Shared Sub Main()
+        Application.Run(New AuthenticationForm())
+    End Sub
+
     Public Sub New()
         MyBase.New()
 
