@@ -26,6 +26,7 @@ Public Class Order
 
 		' ShowDialog blocks here until the sign-in dialog closes.
 		ret = Frm.ShowDialog()
+		Frm.Dispose()
 		' Only OK goes on to the cancel message; any other result shows nothing.
 		If ret = DialogResult.OK Then
 			MsgBox(No + "の注文を取消しました。")
